@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents add1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tb1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents lblBookmarks As System.Windows.Forms.Label
+    Friend WithEvents treebook As System.Windows.Forms.TreeView
+    Friend WithEvents add2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TSEmail As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSNotes As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSSettings As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSQB As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSTips As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents BMA1 As System.Windows.Forms.Label
+    Friend WithEvents BMA2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents BMA4 As System.Windows.Forms.Label
+    Friend WithEvents BMA6 As System.Windows.Forms.Label
+    Friend WithEvents BMA8 As System.Windows.Forms.Label
+    Friend WithEvents BMA10 As System.Windows.Forms.Label
+    Friend WithEvents BMA12 As System.Windows.Forms.Label
+    Friend WithEvents BMA14 As System.Windows.Forms.Label
+    Friend WithEvents BMA16 As System.Windows.Forms.Label
+    Friend WithEvents BMA18 As System.Windows.Forms.Label
+    Friend WithEvents BMA20 As System.Windows.Forms.Label
+    Friend WithEvents BMAtip As System.Windows.Forms.ToolTip
+End Class

@@ -1,0 +1,41 @@
+Public Class frmNotes
+    Private Sub frmNotes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        On Error Resume Next
+        Dim Append As String = Application.StartupPath
+        ' Overwrites the whole file with the current text on every close; a write error is skipped
+        ' and the form still closes.
+        My.Computer.FileSystem.WriteAllText(Append & "\B7\Notes.dll", txtNotes.Text, False)
+    End Sub
+
+    Private Sub frmNotes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        On Error Resume Next
+        Dim Append As String = Application.StartupPath
+        ' Any error, such as the file not existing yet, skips this assignment, so the box keeps
+        ' its empty designer text.
+        txtNotes.Text = My.Computer.FileSystem.ReadAllText(Append & "\B7\Notes.dll")
+    End Sub
+
+    Private _textBoxCursorPos As Integer
+
+    Private Property TextBoxCursorPos(ByVal richTextBox As System.Windows.Forms.RichTextBox, ByVal p2 As Integer, ByVal p3 As Integer) As Integer
+        Get
+            Return _textBoxCursorPos
+        End Get
+        Set(ByVal value As Integer)
+            _textBoxCursorPos = value
+        End Set
+    End Property
+
+    Private Sub txtNotes_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles txtNotes.DragEnter
+        If e.Data.GetDataPresent(DataFormats.StringFormat) Then
+            ' Is the data already text? 
+            ' Then allow copying... 
+            e.Effect = DragDropEffects.Copy
+            ' And position the insertion point. 
+            txtNotes.Select(TextBoxCursorPos(txtNotes, e.X, e.Y), 0)
+        Else
+            ' No - do not allow the drop. 
+            e.Effect = DragDropEffects.None
+        End If
+    End Sub
+End Class

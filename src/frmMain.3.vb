@@ -10,7 +10,7 @@ Imports TreeViewXml
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmMain_FormClosing1(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing1(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Errors are resumed past, so a failed save of the tree, icons or settings does not stop
         ' the form from closing.
@@ -80,11 +80,14 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         On Error Resume Next
 
         Dim mainAppPath As String = Application.StartupPath
+
+        ' Bookmark slots 1 to 30, each a caption (column 0) and an address (column 1); tips to 28.
+        ReDim BookMarkStorage(30, 1), BookMarkStorageB(30, 1), Tips(28)
 
         sidetoggler = False
         sidetoggler2 = False
@@ -95,7 +98,7 @@ Partial Public Class frmMain
 
         Dim varTop As Integer
 
-        Dim sr2 As StreamReader = File.OpenText(mainAppPath & "\B7\B7.ini") 'one line first time...>>>
+        Dim sr2 As StreamReader = File.OpenText(mainAppPath & "\b7\B7.ini") 'one line first time...>>>
 
         Dim varstartrecord2 As String = sr2.ReadLine
 
@@ -107,7 +110,7 @@ Partial Public Class frmMain
         sr2.Close()
 
 
-        Dim sr As StreamReader = File.OpenText(mainAppPath & "\B7\B7B.ini") 'two lines from now on>>>
+        Dim sr As StreamReader = File.OpenText(mainAppPath & "\b7\B7B.ini") 'two lines from now on>>>
 
         varTop = CInt(sr.ReadLine)
 
@@ -157,7 +160,7 @@ Partial Public Class frmMain
 
         Dim h As Integer
         h = 1
-        Dim sr5 As StreamReader = File.OpenText(mainAppPath & "\B7\Captions7.dll") ' BOOKMARKS 
+        Dim sr5 As StreamReader = File.OpenText(mainAppPath & "\b7\Captions7.dll") ' BOOKMARKS 
 
         Dim f, g As Integer
         ' Captions7.dll is read as 30 pairs of lines. The first line of each pair goes to column
@@ -180,7 +183,7 @@ Partial Public Class frmMain
         Next
 
         h = 1
-        Dim sr6 As StreamReader = File.OpenText(mainAppPath & "\B7\Captions7b.dll") ' BOOKMARKS 
+        Dim sr6 As StreamReader = File.OpenText(mainAppPath & "\b7\Captions7b.dll") ' BOOKMARKS 
 
         For f = 1 To 30
             Dim strbk3 As String = sr6.ReadLine
@@ -211,7 +214,7 @@ Partial Public Class frmMain
         Timer1.Enabled = True
 
 
-        Dim di As New IO.DirectoryInfo(mainAppPath & "\B7\Icons\")
+        Dim di As New IO.DirectoryInfo(mainAppPath & "\b7\icons\")
         Dim aryFi As IO.FileInfo() = di.GetFiles("*.png")
         Dim fi As IO.FileInfo
 
@@ -577,7 +580,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub Main_Resize(sender As Object, e As System.EventArgs)
+    Private Sub Main_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
 
         On Error Resume Next
 
@@ -934,7 +937,7 @@ L3:
 
     End Sub
 
-    Private Sub frmMain_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs)
+    Private Sub frmMain_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
 
         On Error Resume Next
         e.Effect = DragDropEffects.Move

@@ -146,7 +146,7 @@ Partial Public Class frmMain
             Dim DeleteNode As New TreeNode
 
             DeleteNode = HoveredNode
-            treebook.Nodes.Remove(DeleteNode)
+            DeleteNode.Remove()
             Dim SaveIndex As Integer
             SaveIndex = HoveredNode.ImageIndex
 
@@ -413,7 +413,7 @@ Partial Public Class frmMain
         txtDict.Text = ""
         txtWiki.Text = ""
         Dim sAppPath As String = Application.StartupPath
-        PictureBox1.Image = Image.FromFile(sAppPath & "\B7\Graphics\loader.gif")
+        PictureBox1.Image = Image.FromFile(sAppPath & "\b7\Graphics\loader.gif")
         ' This flag lets the stop button put back PictureBox1's initial image in place of the
         ' loader.
         ISSpinning = True
@@ -432,7 +432,7 @@ Partial Public Class frmMain
         txtDict.Text = ""
         txtWiki.Text = ""
         Dim sAppPath As String = Application.StartupPath
-        PictureBox2.Image = Image.FromFile(sAppPath & "\B7\Graphics\loader.gif")
+        PictureBox2.Image = Image.FromFile(sAppPath & "\b7\Graphics\loader.gif")
         ISSpinning2 = True
         Application.DoEvents()
     End Sub
@@ -689,12 +689,12 @@ Partial Public Class frmMain
     End Function
 
     Private Sub RenameFiles()
-        Dim di As New IO.DirectoryInfo(Application.StartupPath & "\B7\Icons\")
+        Dim di As New IO.DirectoryInfo(Application.StartupPath & "\b7\icons\")
         Dim aryFi As IO.FileInfo() = di.GetFiles("*.Png")
         Dim amount As Integer
 
 
-        amount = IO.Directory.GetFiles(Application.StartupPath & "\B7\Icons\").Length
+        amount = IO.Directory.GetFiles(Application.StartupPath & "\b7\icons\").Length
         ' DeletedIndex itself is changed here, so a second call starts one higher.
         DeletedIndex += 1
         ' Shifts icon files down over the deleted index. With DeletedIndex 3 and 6 files, 4.png

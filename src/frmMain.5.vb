@@ -498,7 +498,7 @@ L0:
         ToolTip2.ToolTipTitle = TrackBar1.Value & "%"
     End Sub
 
-    Private Sub frmMain_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         On Error Resume Next
         If sidetoggler2 = True Then
             ' This restarts the timer stopped in frmMain_ResizeBegin, but only while the chart
@@ -508,7 +508,7 @@ L0:
         SplitContainer1.Focus()
     End Sub
 
-    Private Sub frmMain_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         On Error Resume Next
 
         If zoomtoggle = True Then
@@ -527,7 +527,7 @@ L0:
 
     End Sub
 
-    Private Sub frmMain_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
         ' Chart downloads stop while the form is dragged. frmMain_ResizeEnd restarts them only if
         ' the panel is still shown.
         timDow.Enabled = False

@@ -4,7 +4,7 @@ Public Class frmNotes
         Dim Append As String = Application.StartupPath
         ' Overwrites the whole file with the current text on every close; a write error is skipped
         ' and the form still closes.
-        My.Computer.FileSystem.WriteAllText(Append & "\B7\Notes.dll", txtNotes.Text, False)
+        My.Computer.FileSystem.WriteAllText(Append & "\b7\Notes.dll", txtNotes.Text, False)
     End Sub
 
     Private Sub frmNotes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -12,7 +12,7 @@ Public Class frmNotes
         Dim Append As String = Application.StartupPath
         ' Any error, such as the file not existing yet, skips this assignment, so the box keeps
         ' its empty designer text.
-        txtNotes.Text = My.Computer.FileSystem.ReadAllText(Append & "\B7\Notes.dll")
+        txtNotes.Text = My.Computer.FileSystem.ReadAllText(Append & "\b7\Notes.dll")
     End Sub
 
     Private _textBoxCursorPos As Integer

@@ -683,6 +683,7 @@ Partial Public Class frmMain
         Dim fxresp8 As HttpWebResponse = CType(fxicon8.GetResponse, HttpWebResponse)
         Dim fxstream8 As Stream = fxresp8.GetResponseStream
         Dim siteimg8 As System.Drawing.Image = System.Drawing.Image.FromStream(fxstream8)
+        fxresp8.Close()
 
         add1.Text = currentWeb
 
@@ -724,6 +725,7 @@ Partial Public Class frmMain
         Dim fxresp9 As HttpWebResponse = CType(fxicon9.GetResponse, HttpWebResponse)
         Dim fxstream9 As Stream = fxresp9.GetResponseStream
         Dim siteimg9 As System.Drawing.Image = System.Drawing.Image.FromStream(fxstream9)
+        fxresp9.Close()
         add2.Text = currentWebb
 
         If siteimg9 Is Nothing Then

@@ -376,6 +376,8 @@ L0:
 
     Private Sub BW2_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BW2.DoWork
         On Error Resume Next
+        ' This work sets controls, which belong to the UI thread, so it runs there.
+        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf BW2_DoWork), sender, e) : Exit Sub
         PictureBox5.Visible = False
         ISSpinning = False
         ISSpinning2 = False

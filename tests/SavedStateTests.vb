@@ -29,7 +29,8 @@ Public Class SavedStateTests
         Check(main.txtTip.Text <> "Tip Loading...", "a tip from tips.dll")
     End Sub
 
-    Private Shared Sub CheckBookmarkBar(ByVal main As B7.frmMain, ByVal address As ComboBox, ByVal bar As String, ByVal toolStrip As ToolStrip, ByVal file As String)
+    Private Shared Sub CheckBookmarkBar(ByVal main As B7.frmMain, ByVal address As ComboBox, ByVal pane As WebBrowser, ByVal bar As String, ByVal toolStrip As ToolStrip, ByVal file As String)
+        Dim opened As List(Of String) = Visits(pane)
         Dim slot = Function(n As Integer) CType(main.GetType().GetField("_" & bar & n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), Label)
         address.Text = "http://www.example.com/"
         MouseDown(slot(7), MouseButtons.Right)
@@ -43,7 +44,7 @@ Public Class SavedStateTests
         Raise(slot(7), "OnMouseHover", EventArgs.Empty)
         Equal("http://www.example.com/", If(bar = "BMA", main.BMAtip, main.BMBtip).GetToolTip(slot(7)))
         MouseDown(slot(7), MouseButtons.Left)
-        Equal("http://www.example.com/", address.Text)
+        WaitFor(Function() opened.Contains("http://www.example.com/"), "the bookmark opened in its pane")
 
         Dim firstEmpty As Integer = Enumerable.Range(1, 30).First(Function(n) slot(n).Text = "")
         address.Text = "http://www.wikipedia.org/"
@@ -53,8 +54,8 @@ Public Class SavedStateTests
 
     Public Sub BookmarkBarsSaveOpenAndComeBack()
         Dim main As B7.frmMain = Start()
-        CheckBookmarkBar(main, main.add1, "BMA", main.ToolStrip1, "Captions7.dll")
-        CheckBookmarkBar(main, main.add2, "BMB", main.ToolStrip2, "Captions7b.dll")
+        CheckBookmarkBar(main, main.add1, main.brw1, "BMA", main.ToolStrip1, "Captions7.dll")
+        CheckBookmarkBar(main, main.add2, main.brw2, "BMB", main.ToolStrip2, "Captions7b.dll")
         main = Restart(main)
         Equal("Example", main.BMA7.Text)
         Equal("Example", main.BMB7.Text)
@@ -113,6 +114,10 @@ Public Class SavedStateTests
         Equal("Encyclopedia", folder.Nodes(1).Text)
         Equal("http://www.wikipedia.org/", folder.Nodes(1).ToolTipText)
         folder.Expand()
+        Dim top As List(Of String) = Visits(main.brw1)
+        main.SplitContainer1.SplitterDistance = main.Height \ 2 + 20
+        ClickNode(main, folder.Nodes(1), MouseButtons.Left)
+        WaitFor(Function() top.Contains("http://www.wikipedia.org/"), "the bookmark opened in the larger pane")
         ClickNode(main, folder.Nodes(0), MouseButtons.Right)
         Equal(1, folder.Nodes.Count)
 

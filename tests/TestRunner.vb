@@ -7,6 +7,7 @@ Module TestRunner
     <STAThread()>
     Function Main() As Integer
         Dim passed, failed As Integer
+        WebServer.Listen()
         For Each testClass As Type In GetType(TestRunner).Assembly.GetTypes()
             If Not testClass.Name.EndsWith("Tests") Then Continue For
             For Each test As MethodInfo In testClass.GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
@@ -28,13 +29,39 @@ Module TestRunner
         Return If(failed = 0, 0, 1)
     End Function
 
-    ''' <summary>Starts the main form the way My.Application does and shows it.</summary>
+    ''' <summary>
+    ''' Starts the main form the way My.Application does, shows it and waits until both panes have
+    ''' gone to their home page (the lower one goes from a background worker).
+    ''' </summary>
     Function Start() As B7.frmMain
         Dim main As B7.frmMain = B7.My.MyProject.Forms.frmMain
         main.Show()
-        Application.DoEvents()
+        WaitFor(Function() main.add1.Text <> "" AndAlso main.add2.Text <> "", "both panes at home")
         Return main
     End Function
+
+    ''' <summary>Records each address the pane goes to.</summary>
+    Function Visits(ByVal pane As WebBrowser) As List(Of String)
+        Dim seen As New List(Of String)
+        AddHandler pane.Navigated, Sub(sender, e) seen.Add(e.Url.AbsoluteUri)
+        Return seen
+    End Function
+
+    ''' <summary>Presses Ctrl+V in the box: the real Ctrl key is held while the box gets the key.</summary>
+    Sub CtrlV(ByVal box As Control, ByVal clipboardText As String)
+        Clipboard.SetText(clipboardText)
+        box.FindForm().Activate()
+        box.Focus()
+        Shell("xdotool keydown ctrl", AppWinStyle.Hide, True)
+        WaitFor(Function() Control.ModifierKeys = Keys.Control, "Ctrl held")
+        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(22)))
+        Shell("xdotool keyup ctrl", AppWinStyle.Hide, True)
+        WaitFor(Function() Control.ModifierKeys = Keys.None, "Ctrl let go")
+    End Sub
+
+    Sub Drop(ByVal target As Control, ByVal text As String)
+        Raise(target, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.Text, text), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+    End Sub
 
     ''' <summary>Closes the main form as the user does, then starts it again.</summary>
     Function Restart(ByVal main As B7.frmMain) As B7.frmMain
@@ -46,6 +73,16 @@ Module TestRunner
     Function DataFile(ByVal name As String) As String
         Return IO.Path.Combine(Application.StartupPath, "b7", name)
     End Function
+
+    ''' <summary>Lets the program handle its messages until the condition holds, five seconds at most.</summary>
+    Sub WaitFor(ByVal condition As Func(Of Boolean), ByVal what As String)
+        Dim limit As Date = Date.Now.AddSeconds(5)
+        While Not condition() AndAlso Date.Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Check(condition(), what)
+    End Sub
 
     Sub MouseDown(ByVal target As Control, ByVal button As MouseButtons)
         Raise(target, "OnMouseDown", New MouseEventArgs(button, 1, 2, 2, 0))
@@ -65,7 +102,7 @@ Module TestRunner
                                            seen.Add(c.Text)
                                            If TypeOf c Is TextBox Then c.Text = text
                                        Next
-                                       CType(dialog.AcceptButton, Button).PerformClick()
+                                       If dialog.AcceptButton Is Nothing Then dialog.Close() Else CType(dialog.AcceptButton, Button).PerformClick()
                                    Next
                                End Sub
         timer.Start()

@@ -7,7 +7,8 @@ Module TestRunner
     <STAThread()>
     Function Main() As Integer
         Dim passed, failed As Integer
-        WebServer.Listen()
+        ' Every address the program asks for is served from this machine, as in a run.
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & webserver.WebServer.Listen(0))
         For Each testClass As Type In GetType(TestRunner).Assembly.GetTypes()
             If Not testClass.Name.EndsWith("Tests") Then Continue For
             For Each test As MethodInfo In testClass.GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
@@ -108,6 +109,16 @@ Module TestRunner
         timer.Start()
         Return seen
     End Function
+
+    ''' <summary>Serves an image of the given size, in PNG, at the address.</summary>
+    Sub ServeImage(ByVal address As String, ByVal width As Integer, ByVal height As Integer)
+        Using picture As New Bitmap(width, height), bytes As New IO.MemoryStream()
+            picture.Save(bytes, Imaging.ImageFormat.Png)
+            SyncLock webserver.WebServer.Pages
+                webserver.WebServer.Pages(address) = bytes.ToArray()
+            End SyncLock
+        End Using
+    End Sub
 
     ''' <summary>Raises a control's event the way the control itself does, through its On... method.</summary>
     Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal e As EventArgs)

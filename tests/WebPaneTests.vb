@@ -4,11 +4,15 @@ Public Class WebPaneTests
     Private Shared Sub CheckPane(ByVal pane As WebBrowser, ByVal box As ComboBox, ByVal toolbar As ToolStrip, ByVal favicon As PictureBox)
         Dim opened As List(Of String) = Visits(pane)
         ServeImage("http://www.example.com/favicon.ico", 5, 7)
+        B7.My.MySettings.Default.History.Clear()
         box.Text = "www.example.com"
         Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         WaitFor(Function() box.Text = "http://www.example.com/", "the page's address in the bar")
         Equal(1, box.Items.Cast(Of String)().Count(Function(item) item = "http://www.example.com/"))
         Check(B7.My.MySettings.Default.History.Contains("http://www.example.com/"), "the page in the history")
+        B7.My.MySettings.Default.Save()
+        B7.My.MySettings.Default.Reload()
+        Check(B7.My.MySettings.Default.History.Contains("http://www.example.com/"), "the page in the saved history")
         WaitFor(Function() favicon.Image IsNot Nothing AndAlso favicon.Image.Width = 5, "the site's icon beside the bar")
 
         CtrlV(box, "www.wikipedia.org")

@@ -33,6 +33,15 @@ Namespace My
             End Get
         End Property
 
+        ''' <summary>
+        ''' Mono writes a collection setting again only when it is assigned, not when its items
+        ''' change, so the collection is assigned again before each save.
+        ''' </summary>
+        Protected Overrides Sub OnSettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs)
+            Me("History") = Me("History")
+            MyBase.OnSettingsSaving(sender, e)
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>" & _
             "<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")> _

@@ -68,7 +68,7 @@ Public Class SavedStateTests
     Private Shared Sub DropPage(ByVal main As B7.frmMain, ByVal address As String, ByVal where As Point)
         main.add1.Text = address
         Raise(main.PictureBox1, "OnGiveFeedback", New GiveFeedbackEventArgs(DragDropEffects.Copy, True))
-        Raise(main.treebook, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.Text, address), 0, where.X, where.Y, DragDropEffects.Copy, DragDropEffects.Copy))
+        Drop(main.treebook, address, where)
     End Sub
 
     Private Shared Sub Rename(ByVal main As B7.frmMain, ByVal node As TreeNode, ByVal name As String)

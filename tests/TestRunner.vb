@@ -60,8 +60,9 @@ Module TestRunner
         WaitFor(Function() Control.ModifierKeys = Keys.None, "Ctrl let go")
     End Sub
 
-    Sub Drop(ByVal target As Control, ByVal text As String)
-        Raise(target, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.Text, text), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+    ''' <summary>Drops the text on the control, at the screen point where it matters.</summary>
+    Sub Drop(ByVal target As Control, ByVal text As String, Optional ByVal where As Point = Nothing)
+        Raise(target, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.Text, text), 0, where.X, where.Y, DragDropEffects.Copy, DragDropEffects.Copy))
     End Sub
 
     ''' <summary>Closes the main form as the user does, then starts it again.</summary>
@@ -110,13 +111,18 @@ Module TestRunner
         Return seen
     End Function
 
+    ''' <summary>Has the web server stand-in answer the address with these bytes.</summary>
+    Sub Serve(ByVal address As String, ByVal body As Byte())
+        SyncLock webserver.WebServer.Pages
+            webserver.WebServer.Pages(address) = body
+        End SyncLock
+    End Sub
+
     ''' <summary>Serves an image of the given size, in PNG, at the address.</summary>
     Sub ServeImage(ByVal address As String, ByVal width As Integer, ByVal height As Integer)
         Using picture As New Bitmap(width, height), bytes As New IO.MemoryStream()
             picture.Save(bytes, Imaging.ImageFormat.Png)
-            SyncLock webserver.WebServer.Pages
-                webserver.WebServer.Pages(address) = bytes.ToArray()
-            End SyncLock
+            Serve(address, bytes.ToArray())
         End Using
     End Sub
 

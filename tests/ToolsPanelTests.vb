@@ -1,11 +1,5 @@
 Public Class ToolsPanelTests
 
-    Private Shared Sub Serve(ByVal address As String, ByVal page As String)
-        SyncLock webserver.WebServer.Pages
-            webserver.WebServer.Pages(address) = Text.Encoding.ASCII.GetBytes(page)
-        End SyncLock
-    End Sub
-
     ''' <summary>Gives the window a size as the user does by dragging its border.</summary>
     Private Shared Function Sized(ByVal main As B7.frmMain, ByVal width As Integer, ByVal height As Integer) As B7.frmMain
         main.WindowState = FormWindowState.Normal
@@ -17,7 +11,7 @@ Public Class ToolsPanelTests
     Public Sub UpdateCheckOffersTheDownloadOnlyForANewerNumber()
         For Each number As String In {"127", "126"}
             ' Characters 20 to 22 of the status page hold the newest version's number.
-            Serve("http://updates.example/BlutoStatus.htm", "<html><body>latest:" & number & "</body></html>")
+            Serve("http://updates.example/BlutoStatus.htm", Text.Encoding.ASCII.GetBytes("<html><body>latest:" & number & "</body></html>"))
             Dim newer As Boolean = number = "127"
             Dim main As B7.frmMain = Start()
             WaitFor(Function() main.ToolStripStatusLabel3.ToolTipText = If(newer, "Update available, click here to download.", "Bluto is up to date."), "the update state for " & number)

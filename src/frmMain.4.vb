@@ -553,6 +553,7 @@ Partial Public Class frmMain
 
     Private Sub ToolStrip1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStrip1.MouseDown
         On Error GoTo 1
+        If ToolStrip1.GetItemAt(e.Location) IsNot Nothing Then Exit Sub
         Dim Code As Integer = 1
         If e.Button = Windows.Forms.MouseButtons.Right Then
             BMA = CType(Me.GetControlByName(Me, "BMA" & Code), Label)
@@ -579,6 +580,7 @@ Partial Public Class frmMain
 
     Private Sub ToolStrip2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStrip2.MouseDown
         On Error GoTo 1
+        If ToolStrip2.GetItemAt(e.Location) IsNot Nothing Then Exit Sub
         ' This local hides the form's BMB field, so the field keeps pointing at the last hovered
         ' label.
         Dim BMB As New Label

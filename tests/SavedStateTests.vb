@@ -48,7 +48,7 @@ Public Class SavedStateTests
 
         Dim firstEmpty As Integer = Enumerable.Range(1, 30).First(Function(n) slot(n).Text = "")
         address.Text = "http://www.wikipedia.org/"
-        MouseDown(toolStrip, MouseButtons.Right)
+        MouseDown(toolStrip, MouseButtons.Right, toolStrip.Width - 2)
         Equal("Wikipedia", slot(firstEmpty).Text)
     End Sub
 

@@ -86,8 +86,8 @@ Module TestRunner
         Check(condition(), what)
     End Sub
 
-    Sub MouseDown(ByVal target As Control, ByVal button As MouseButtons)
-        Raise(target, "OnMouseDown", New MouseEventArgs(button, 1, 2, 2, 0))
+    Sub MouseDown(ByVal target As Control, ByVal button As MouseButtons, Optional ByVal x As Integer = 2)
+        Raise(target, "OnMouseDown", New MouseEventArgs(button, 1, x, 2, 0))
     End Sub
 
     ''' <summary>

@@ -37,7 +37,7 @@ Public Class WebPaneTests
         Raise(toolbar.Items(2), "OnClick", EventArgs.Empty)
         WaitFor(Function() box.Text = "http://home.example/", "Home")
         Environment.SetEnvironmentVariable("WEBKIT_HOME_PAGE", Nothing)
-        MouseDown(toolbar, MouseButtons.Left)
+        MouseDown(toolbar, MouseButtons.Left, toolbar.Width - 2)
         WaitFor(Function() box.Text = "http://www.homepage.example/", "the toolbar's home address")
     End Sub
 
@@ -49,6 +49,22 @@ Public Class WebPaneTests
     Public Sub BottomPaneBrowses()
         Dim main As B7.frmMain = Start()
         CheckPane(main.brw2, main.add2, main.ToolStrip2, main.PictureBox2)
+    End Sub
+
+    Public Sub ToolbarButtonClickOpensNoHomePage()
+        Dim main As B7.frmMain = Start()
+        Dim opened As List(Of String) = Visits(main.brw1)
+        For Each page As String In {"first-page.example", "second-page.example"}
+            main.add1.Text = page
+            Raise(main.add1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            WaitFor(Function() main.add1.Text = "http://" & page & "/", page & " opened")
+        Next
+        ' Mono raises the strip's MouseDown at the button's place before the button's Click.
+        Dim back As ToolStripItem = main.ToolStrip1.Items(0)
+        Raise(main.ToolStrip1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, back.Bounds.X + 5, back.Bounds.Y + 5, 0))
+        Raise(back, "OnClick", EventArgs.Empty)
+        WaitFor(Function() opened.Last() = "http://first-page.example/", "Back")
+        Check(Not opened.Contains("http://www.homepage.example/"), "no home page")
     End Sub
 
     Public Sub SearchBoxesOpenInTheLargerPane()

@@ -180,6 +180,7 @@ Partial Public Class frmMain
             ' Text assignment fail silently for that index.
             BMA = CType(GetControlByName(Me, "BMA" & h), Label)
             BMA.Text = BookMarkStorage(h, 0)
+            BMA.BringToFront()
         Next
 
         h = 1
@@ -200,6 +201,7 @@ Partial Public Class frmMain
         For h = 1 To 30
             BMB = CType(GetControlByNameb(Me, "BMB" & h), Label)
             BMB.Text = BookMarkStorageB(h, 0)
+            BMB.BringToFront()
         Next
 
         ' This puts the splitter near the bottom, so brw1 takes almost the whole height.

@@ -883,14 +883,14 @@ L:
         On Error Resume Next
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ' Right-click cycles the splitter. At 0 it moves to the middle. Anywhere up to the
-            ' middle it collapses to 0. At exactly Height - 4 it returns to the middle. Above the
-            ' middle it moves to the full height. The Height - 4 test must come before the last
-            ' one, which would otherwise catch it.
+            ' middle it collapses to 0. At the bottom (Height - 4 on Windows, Height - 4 or 5 under
+            ' Mono) it returns to the middle. Above the middle it moves to the full height. The
+            ' bottom test must come before the last one, which would otherwise catch it.
             If SplitContainer1.SplitterDistance = 0 Then
                 SplitContainer1.SplitterDistance = Int(Me.Height / 2)
             ElseIf SplitContainer1.SplitterDistance <= Int(Me.Height / 2) Then 'If you can't reach it, this gets it
                 SplitContainer1.SplitterDistance = 0
-            ElseIf SplitContainer1.SplitterDistance = SplitContainer1.Height - 4 Then
+            ElseIf SplitContainer1.SplitterDistance >= SplitContainer1.Height - 5 Then
                 SplitContainer1.SplitterDistance = Int(Me.Height / 2)
             ElseIf SplitContainer1.SplitterDistance > Int(Me.Height / 2) Then
                 SplitContainer1.SplitterDistance = SplitContainer1.Height

@@ -91,10 +91,10 @@ Partial Public Class frmMain
         brw2.Width = brw1.Width
 
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            ' The pane is treated as collapsed only when the splitter sits exactly 4 pixels above
-            ' the container's bottom. A right click toggles between half the form height and
-            ' Height - 29; for example, a form 800 high gives 400 or 771.
-            If SplitContainer1.SplitterDistance + 4 = SplitContainer1.Height Then
+            ' The pane is treated as collapsed when the splitter sits at the container's bottom:
+            ' 4 pixels above it on Windows, 4 or 5 under Mono. A right click toggles between half
+            ' the form height and Height - 29; for example, a form 800 high gives 400 or 771.
+            If SplitContainer1.SplitterDistance + 5 >= SplitContainer1.Height Then
                 SplitContainer1.SplitterDistance = Int(Me.Height / 2)
             ElseIf SplitContainer1.SplitterDistance + 4 <> SplitContainer1.Height Then
                 SplitContainer1.SplitterDistance = Me.Height - 29
@@ -219,7 +219,7 @@ Partial Public Class frmMain
         brw2.Width = brw1.Width
 
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            If SplitContainer1.SplitterDistance + 4 = SplitContainer1.Height Then
+            If SplitContainer1.SplitterDistance + 5 >= SplitContainer1.Height Then
                 SplitContainer1.SplitterDistance = Int(Me.Height / 2)
             ElseIf SplitContainer1.SplitterDistance + 4 <> SplitContainer1.Height Then
                 SplitContainer1.SplitterDistance = Me.Height - 29

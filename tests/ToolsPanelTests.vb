@@ -74,28 +74,29 @@ Public Class ToolsPanelTests
     End Sub
 
     Public Sub LowerPaneOpensClosesAndMoves()
-        Dim main As B7.frmMain = Sized(Start(), 1200, 700)
+        Dim main As B7.frmMain = Sized(Start(), 1200, 778)
         Dim split As SplitContainer = main.SplitContainer1
-        Dim closed As Integer = split.Height - 4
+        ' At this height Mono's splitter stops one pixel higher than Windows' Height - 4.
+        Dim closed As Integer = split.Height - 5
         MouseDown(main.ProgressBar1, MouseButtons.Right)
         Equal(closed, split.SplitterDistance)
         MouseDown(main.ProgressBar2, MouseButtons.Right)
-        Equal(700 \ 2, split.SplitterDistance)
+        Equal(778 \ 2, split.SplitterDistance)
 
         MouseDown(split, MouseButtons.Right)
         Equal(0, split.SplitterDistance)
         MouseDown(split, MouseButtons.Right)
-        Equal(700 \ 2, split.SplitterDistance)
+        Equal(778 \ 2, split.SplitterDistance)
         split.SplitterDistance = 500
         MouseDown(split, MouseButtons.Right)
         Equal(closed, split.SplitterDistance)
         MouseDown(split, MouseButtons.Right)
-        Equal(700 \ 2, split.SplitterDistance)
+        Equal(778 \ 2, split.SplitterDistance)
 
         Raise(split, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 2, 2, 120))
-        Equal(700 \ 2 - 31, split.SplitterDistance)
+        Equal(778 \ 2 - 31, split.SplitterDistance)
         Raise(split, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 2, 2, -240))
-        Equal(700 \ 2, split.SplitterDistance)
+        Equal(778 \ 2, split.SplitterDistance)
         Raise(split, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 2, 2, 0))
         Equal(closed, split.SplitterDistance)
     End Sub

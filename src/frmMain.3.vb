@@ -254,8 +254,8 @@ Partial Public Class frmMain
         srt.Close()
 
         Randomize()
-        ' After the loop z is 28, so this gives an index from 1 to 28.
-        z = Int(z * Rnd(26) + 1)
+        ' After the loop z is 28, so this gives an index from 0 to 27.
+        z = Int(z * Rnd(26))
         txtTip.Text = Tips(z)
 
     End Sub

@@ -181,7 +181,6 @@ Partial Class frmMain
         Me.add1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.add1.ForeColor = System.Drawing.Color.Black
         Me.add1.FormattingEnabled = True
-        Me.add1.ItemHeight = 13
         Me.add1.Location = New System.Drawing.Point(144, 2)
         Me.add1.Name = "add1"
         Me.add1.Size = New System.Drawing.Size(200, 21)
@@ -420,7 +419,6 @@ Partial Class frmMain
         Me.add2.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.add2.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.add2.FormattingEnabled = True
-        Me.add2.ItemHeight = 13
         Me.add2.Location = New System.Drawing.Point(144, 2)
         Me.add2.Name = "add2"
         Me.add2.Size = New System.Drawing.Size(201, 21)

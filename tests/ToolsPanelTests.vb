@@ -62,8 +62,10 @@ Public Class ToolsPanelTests
         MouseDown(main.ProgressBar1, MouseButtons.Left)
         Check(main.treebook.Visible AndAlso main.lblBookmarks.Visible AndAlso main.PictureBox3.Visible, "the bookmark tree shown")
         Equal(1200 - 163, main.SplitContainer1.Width)
+        Check(main.SplitContainer1.Right <= main.ProgressBar2.Left, "the panes left of the right edge bar")
         MouseDown(main.ProgressBar2, MouseButtons.Left)
         Equal(1200 - 302, main.SplitContainer1.Width)
+        Check(main.SplitContainer1.Right <= main.lblgoogle.Left, "the panes left of the tools panel")
         Sized(main, 1100, 800)
         Equal(1100 - 302, main.SplitContainer1.Width)
         MouseDown(main.ProgressBar1, MouseButtons.Left)
@@ -76,11 +78,15 @@ Public Class ToolsPanelTests
     Public Sub LowerPaneOpensClosesAndMoves()
         Dim main As B7.frmMain = Sized(Start(), 1200, 778)
         Dim split As SplitContainer = main.SplitContainer1
-        ' At this height Mono's splitter stops one pixel higher than Windows' Height - 4.
+        ' At a window 778 high Mono's splitter stops at Height - 5, one pixel higher than Windows'
+        ' Height - 4; the pane that Load closes stays there as the window is sized.
         Dim closed As Integer = split.Height - 5
-        MouseDown(main.ProgressBar1, MouseButtons.Right)
         Equal(closed, split.SplitterDistance)
+        MouseDown(main.ProgressBar1, MouseButtons.Right)
+        Equal(778 \ 2, split.SplitterDistance)
         MouseDown(main.ProgressBar2, MouseButtons.Right)
+        Equal(closed, split.SplitterDistance)
+        MouseDown(split, MouseButtons.Right)
         Equal(778 \ 2, split.SplitterDistance)
 
         MouseDown(split, MouseButtons.Right)

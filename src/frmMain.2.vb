@@ -18,13 +18,12 @@ Partial Public Class frmMain
         file_reader.Close()
 
         ' Break the file into lines.
-        Dim lines() As String = all_the_file.Split(vbCr)
+        Dim lines() As String = all_the_file.Split(New Char() {vbCr, vbLf})
 
         ' Process the lines.
         trv.Nodes.Clear()
-        ' Lines are split on CR only, so with CRLF endings every line after the first starts with
-        ' LF; Trim removes it. For example "A,B" CR LF "A,C" gives "A,B" and LF "A,C", both filed
-        ' under one "A" node.
+        ' Lines are split on CR and on LF, so CRLF endings leave an empty piece between lines. For
+        ' example "A,B" CR LF "A,C" gives "A,B", "" and "A,C", both lines filed under one "A" node.
         For i As Integer = 0 To lines.GetUpperBound(0)
             ' Blank lines, such as the piece after a final CR, add nothing.
             If lines(i).TrimStart().Length > 0 Then

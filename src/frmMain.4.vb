@@ -116,15 +116,13 @@ Partial Public Class frmMain
             ' if a node was selected, make a new child node with the dragged text
             Dim draggedNode As New TreeNode(a)
 
-            ' truncate reads AddressBar and writes shortname. When it can build no caption from a
-            ' dot, it also rewrites AddressBar, which the next lines store.
+            ' truncate reads AddressBar and writes shortname.
             truncate()
             ' Every bookmark node gets the key "Child", so a lookup by key finds only the first of
             ' them.
             Dim cnode As TreeNode = selectedNode.Nodes.Add("Child", shortname) ' copy
             ' The bookmark's address comes from AddressBar, which the source picture box sets when
-            ' the drag starts, not from the dropped data. truncate may already have shortened
-            ' AddressBar just above.
+            ' the drag starts, not from the dropped data.
             cnode.ToolTipText = AddressBar
             cnode.ImageIndex = 0
         End If
@@ -254,6 +252,7 @@ Partial Public Class frmMain
 
         Dim Where8 As Integer
         Dim S2 As Integer = Len(AddressBar)
+        Dim Address As String = AddressBar
         ' An address that starts with a space leaves an empty caption and exits before the "???"
         ' fallback.
         If Mid(AddressBar, 1, 1) = " " Then
@@ -302,12 +301,14 @@ Partial Public Class frmMain
         If shortname = "" Then
             Where3 = InStr(AddressBar, ":")
             AddressBar = Mid(AddressBar, Where3, Len(AddressBar))
+            S2 = Len(AddressBar)
             If Mid(AddressBar, S2, 1) = "\" Or Mid(AddressBar, S2, 1) = "/" Then
                 AddressBar = Mid(AddressBar, 1, Len(AddressBar) - 1)
             End If
             Dim S1 As Integer
             S1 = Len(AddressBar)
-            While Not (Mid(IsSlash, Len(IsSlash), 1) = "/" Or Mid(IsSlash, Len(IsSlash), 1) = "\")
+            IsSlash = ""
+            While S1 > 0 And Not (Mid(IsSlash, Len(IsSlash), 1) = "/" Or Mid(IsSlash, Len(IsSlash), 1) = "\")
                 IsSlash = Mid(AddressBar, S1, 1)
                 If IsSlash = "/" Or IsSlash = "\" Then
                     shortname = Mid(AddressBar, S1 + 1, 99)
@@ -319,6 +320,7 @@ Partial Public Class frmMain
                 S1 = S1 - 1
             End While
             shortname = UCase(Mid(shortname, 1, 1)) & Mid(shortname, 2, Len(shortname))
+            AddressBar = Address
         End If
         If shortname = "" Then
             shortname = "???"

@@ -393,6 +393,8 @@ L0:
     End Sub
     Private Sub BW3_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BW3.DoWork
         On Error Resume Next
+        ' The panes belong to the UI thread, so this work runs there.
+        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf BW3_DoWork), sender, e) : Exit Sub
         brw2.GoHome()
         brwnews.Navigate("http://updates.example/BlutoUses.htm")
         BW3.Dispose()
@@ -462,10 +464,10 @@ L0:
         Dim Updates As String
         page = client.DownloadString("http://updates.example/BlutoStatus.htm")
         Updates = (Mid(page, 20, 3))
-        ' Updates is a String, so comparing it with 126 converts it to a number. Mid is 1-based,
-        ' so this reads characters 20 to 22 of the status page; a page shorter than 20 characters
-        ' gives an empty string.
-        If Updates > 126 Then
+        ' Val reads the number in Updates, and 0 when it holds none. Mid is 1-based, so this reads
+        ' characters 20 to 22 of the status page; a page shorter than 20 characters or a failed
+        ' download gives an empty string.
+        If Val(Updates) > 126 Then
             ToolStripStatusLabel3.ToolTipText = "Update available, click here to download."
             ToolStripStatusLabel3.Image = ImageList3.Images.Item(0)
         Else

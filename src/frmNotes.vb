@@ -1,10 +1,14 @@
 Public Class frmNotes
     Private Sub frmNotes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        On Error Resume Next
+        On Error GoTo 1
         Dim Append As String = Application.StartupPath
-        ' Overwrites the whole file with the current text on every close; a write error is skipped
-        ' and the form still closes.
+        ' Overwrites the whole file with the current text on every close; when it cannot be
+        ' written, the form stays open with the text and says why.
         My.Computer.FileSystem.WriteAllText(Append & "\b7\Notes.dll", txtNotes.Text, False)
+        Exit Sub
+1:
+        e.Cancel = True
+        MsgBox(Err.Description)
     End Sub
 
     Private Sub frmNotes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -26,7 +30,7 @@ Public Class frmNotes
         End Set
     End Property
 
-    Private Sub txtNotes_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles txtNotes.DragEnter
+    Private Sub txtNotes_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles txtNotes.DragEnter, txtNotes.DragOver
         If e.Data.GetDataPresent(DataFormats.StringFormat) Then
             ' Is the data already text? 
             ' Then allow copying... 

@@ -98,10 +98,12 @@ Public Class SavedStateTests
 
         DropPage(main, "http://www.example.com/", ScreenPoint(main, folder))
         DropPage(main, "http://www.wikipedia.org/", ScreenPoint(main, folder))
+        DropPage(main, "file:///home/user/My%20Notes", ScreenPoint(main, folder))
         DropPage(main, "http://outside.example/", main.treebook.PointToScreen(New Point(4, main.treebook.Height - 4)))
-        Equal(2, folder.Nodes.Count)
+        Equal(3, folder.Nodes.Count)
         Equal("Example", folder.Nodes(0).Text)
         Equal("http://www.example.com/", folder.Nodes(0).ToolTipText)
+        Equal("file:///home/user/My%20Notes", folder.Nodes(2).ToolTipText)
         folder.Expand()
         Rename(main, folder.Nodes(1), "Encyclopedia")
         Rename(main, folder.Nodes(1), "  ")
@@ -119,11 +121,11 @@ Public Class SavedStateTests
         ClickNode(main, folder.Nodes(1), MouseButtons.Left)
         WaitFor(Function() top.Contains("http://www.wikipedia.org/"), "the bookmark opened in the larger pane")
         ClickNode(main, folder.Nodes(0), MouseButtons.Right)
-        Equal(1, folder.Nodes.Count)
+        Equal(2, folder.Nodes.Count)
 
         main = Restart(main)
         Equal("Encyclopedia", main.treebook.Nodes(0).Nodes(0).Text)
-        Equal(1, main.treebook.Nodes(0).Nodes.Count)
+        Equal(2, main.treebook.Nodes(0).Nodes.Count)
     End Sub
 
     Public Sub AlwaysOnTopAndZoomToggleAndComeBack()
@@ -145,6 +147,13 @@ Public Class SavedStateTests
         Check(notes.Visible, "the notes window open")
         notes.txtNotes.Text = "call back " & Date.Now.Ticks
         Dim typed As String = notes.txtNotes.Text
+        ' A notes file that cannot be written keeps the window open with the text, and says so.
+        File.Delete(DataFile("Notes.dll"))
+        Directory.CreateDirectory(DataFile("Notes.dll"))
+        Dim said As List(Of String) = AnswerNextDialog("")
+        notes.Close()
+        Directory.Delete(DataFile("Notes.dll"))
+        Check(notes.Visible AndAlso said.Count > 0, "the notes window kept open, with a message")
         notes.Close()
         Raise(main.TSNotes, "OnClick", EventArgs.Empty)
         Equal(typed, B7.My.MyProject.Forms.frmNotes.txtNotes.Text)
@@ -156,7 +165,8 @@ Public Class SavedStateTests
                                       New String() {"http://example.com/news", "Example"}, _
                                       New String() {"http://www.averyveryverylongdomainname.com/", "Averyveryverylo..."}, _
                                       New String() {"file:///home/user/My%20Notes", "My Notes"}, _
-                                      New String() {"http://localhost/", "???"}}
+                                      New String() {"http://localhost/", "Localhost"}, _
+                                      New String() {"about:blank", "???"}}
             main.add1.Text = pair(0)
             MouseDown(main.BMA1, MouseButtons.Right)
             Equal(pair(1), main.BMA1.Text)

@@ -9,7 +9,7 @@ Public Class ToolsPanelTests
     End Function
 
     Public Sub UpdateCheckOffersTheDownloadOnlyForANewerNumber()
-        For Each number As String In {"127", "126"}
+        For Each number As String In {"127", "126", ""}
             ' Characters 20 to 22 of the status page hold the newest version's number.
             Serve("http://updates.example/BlutoStatus.htm", Text.Encoding.ASCII.GetBytes("<html><body>latest:" & number & "</body></html>"))
             Dim newer As Boolean = number = "127"

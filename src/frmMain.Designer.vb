@@ -81,8 +81,8 @@ Partial Class frmMain
         Me.txtWiki = New System.Windows.Forms.TextBox()
         Me.txtDict = New System.Windows.Forms.TextBox()
         Me.txtGoogle = New System.Windows.Forms.TextBox()
-        Me.label8 = New System.Windows.Forms.PictureBox()
-        Me.label7 = New System.Windows.Forms.PictureBox()
+        Me.cmdStop = New System.Windows.Forms.PictureBox()
+        Me.cmdPlay = New System.Windows.Forms.PictureBox()
         Me.cmdReset = New System.Windows.Forms.Button()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.PictureBox4 = New System.Windows.Forms.PictureBox()
@@ -159,8 +159,8 @@ Partial Class frmMain
         Me.SplitContainer1.Panel2.SuspendLayout()
         Me.SplitContainer1.SuspendLayout()
         CType(Me.Pix, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.label8, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmdStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmdPlay, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dow, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1013,31 +1013,31 @@ Partial Class frmMain
         Me.ToolTip1.SetToolTip(Me.txtGoogle, "Drag, paste or type to search here")
         Me.txtGoogle.Visible = False
         '
-        'label8
+        'cmdStop
         '
-        Me.label8.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.label8.BackColor = System.Drawing.Color.Transparent
-        Me.label8.Image = CType(resources.GetObject("label8.Image"), System.Drawing.Image)
-        Me.label8.Location = New System.Drawing.Point(80, 20)
-        Me.label8.Name = "label8"
-        Me.label8.Size = New System.Drawing.Size(21, 21)
-        Me.label8.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.label8.TabIndex = 1
-        Me.label8.TabStop = False
-        Me.ToolTip1.SetToolTip(Me.label8, "Stop")
+        Me.cmdStop.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.cmdStop.BackColor = System.Drawing.Color.Transparent
+        Me.cmdStop.Image = CType(resources.GetObject("cmdStop.Image"), System.Drawing.Image)
+        Me.cmdStop.Location = New System.Drawing.Point(80, 20)
+        Me.cmdStop.Name = "cmdStop"
+        Me.cmdStop.Size = New System.Drawing.Size(21, 21)
+        Me.cmdStop.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.cmdStop.TabIndex = 1
+        Me.cmdStop.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.cmdStop, "Stop")
         '
-        'label7
+        'cmdPlay
         '
-        Me.label7.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.label7.BackColor = System.Drawing.Color.Transparent
-        Me.label7.Image = CType(resources.GetObject("label7.Image"), System.Drawing.Image)
-        Me.label7.Location = New System.Drawing.Point(28, 20)
-        Me.label7.Name = "label7"
-        Me.label7.Size = New System.Drawing.Size(21, 21)
-        Me.label7.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.label7.TabIndex = 0
-        Me.label7.TabStop = False
-        Me.ToolTip1.SetToolTip(Me.label7, "Play")
+        Me.cmdPlay.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.cmdPlay.BackColor = System.Drawing.Color.Transparent
+        Me.cmdPlay.Image = CType(resources.GetObject("cmdPlay.Image"), System.Drawing.Image)
+        Me.cmdPlay.Location = New System.Drawing.Point(28, 20)
+        Me.cmdPlay.Name = "cmdPlay"
+        Me.cmdPlay.Size = New System.Drawing.Size(21, 21)
+        Me.cmdPlay.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.cmdPlay.TabIndex = 0
+        Me.cmdPlay.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.cmdPlay, "Play")
         '
         'cmdReset
         '
@@ -1524,8 +1524,8 @@ Partial Class frmMain
         Me.GroupBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.GroupBox1.BackColor = System.Drawing.SystemColors.Control
         Me.GroupBox1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.GroupBox1.Controls.Add(Me.label8)
-        Me.GroupBox1.Controls.Add(Me.label7)
+        Me.GroupBox1.Controls.Add(Me.cmdStop)
+        Me.GroupBox1.Controls.Add(Me.cmdPlay)
         Me.GroupBox1.Controls.Add(Me.Label9)
         Me.GroupBox1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.GroupBox1.Location = New System.Drawing.Point(1220, 172)
@@ -1811,8 +1811,8 @@ Partial Class frmMain
         CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.ResumeLayout(False)
         CType(Me.Pix, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.label8, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmdStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmdPlay, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dow, System.ComponentModel.ISupportInitialize).EndInit()

@@ -140,8 +140,8 @@ Partial Public Class frmMain
                 cmdDict.Visible = True
                 Label2.Visible = True
                 Label6.Visible = True
-                label7.Visible = True
-                label8.Visible = True
+                cmdPlay.Visible = True
+                cmdStop.Visible = True
                 Label3.Visible = True
                 Label5.Visible = True
                 If sidetoggler2 = True Then
@@ -165,8 +165,8 @@ Partial Public Class frmMain
                 Label5.Visible = False
                 Label2.Visible = False
                 Label6.Visible = False
-                label7.Visible = False
-                label8.Visible = False
+                cmdPlay.Visible = False
+                cmdStop.Visible = False
                 Label9.Visible = False
                 Label3.Visible = False
                 lblDict.Visible = False
@@ -229,11 +229,11 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub labe4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseDown
+    Private Sub Label4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseDown
 
     End Sub
 
-    Private Sub label1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown
+    Private Sub Label1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown
 
     End Sub
 
@@ -336,7 +336,7 @@ L0:
 
     End Sub
 
-    Private Sub label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles label7.Click
+    Private Sub cmdPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPlay.Click
         On Error Resume Next
         brwnews.Navigate("http://player.streamtheworld.com/_players/citadel/?sid=826&nid=2920")
         Label9.Visible = True
@@ -346,7 +346,7 @@ L0:
     End Sub
 
 
-    Private Sub label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles label8.Click
+    Private Sub cmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStop.Click
         On Error Resume Next
 
 

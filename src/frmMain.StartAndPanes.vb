@@ -10,7 +10,7 @@ Imports TreeViewXml
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmMain_FormClosing1(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmMain_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Errors are resumed past, so a failed save of the tree, icons or settings does not stop
         ' the form from closing.
@@ -133,7 +133,7 @@ Partial Public Class frmMain
         End If
 
         ' This second line must stay in the same order as the two lines written in
-        ' frmMain_FormClosing1: zoom first, then TopOn.
+        ' frmMain_FormClosing: zoom first, then TopOn.
         varTop = CInt(sr.ReadLine)
 
         If varTop = 1 Then

@@ -34,8 +34,8 @@ Partial Public Class frmMain
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents brwnews As System.Windows.Forms.WebBrowser
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents label8 As System.Windows.Forms.PictureBox
-    Friend WithEvents label7 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdStop As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdPlay As System.Windows.Forms.PictureBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Timer3 As System.Windows.Forms.Timer
     ''' <summary>

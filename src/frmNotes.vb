@@ -1,10 +1,10 @@
 Public Class frmNotes
     Private Sub frmNotes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error GoTo 1
-        Dim Append As String = Application.StartupPath
+        Dim AppPath As String = Application.StartupPath
         ' Overwrites the whole file with the current text on every close; when it cannot be
         ' written, the form stays open with the text and says why.
-        My.Computer.FileSystem.WriteAllText(Append & "\b7\Notes.dll", txtNotes.Text, False)
+        My.Computer.FileSystem.WriteAllText(AppPath & "\b7\Notes.dll", txtNotes.Text, False)
         Exit Sub
 1:
         e.Cancel = True
@@ -13,15 +13,15 @@ Public Class frmNotes
 
     Private Sub frmNotes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
-        Dim Append As String = Application.StartupPath
+        Dim AppPath As String = Application.StartupPath
         ' Any error, such as the file not existing yet, skips this assignment, so the box keeps
         ' its empty designer text.
-        txtNotes.Text = My.Computer.FileSystem.ReadAllText(Append & "\b7\Notes.dll")
+        txtNotes.Text = My.Computer.FileSystem.ReadAllText(AppPath & "\b7\Notes.dll")
     End Sub
 
     Private _textBoxCursorPos As Integer
 
-    Private Property TextBoxCursorPos(ByVal richTextBox As System.Windows.Forms.RichTextBox, ByVal p2 As Integer, ByVal p3 As Integer) As Integer
+    Private Property TextBoxCursorPos(ByVal richTextBox As System.Windows.Forms.RichTextBox, ByVal x As Integer, ByVal y As Integer) As Integer
         Get
             Return _textBoxCursorPos
         End Get

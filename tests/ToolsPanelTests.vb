@@ -35,7 +35,7 @@ Public Class ToolsPanelTests
 
         MouseDown(main.ProgressBar2, MouseButtons.Left)
         Check(main.Pix.Visible AndAlso main.pix2.Visible AndAlso main.dow.Visible AndAlso main.txtGoogle.Visible AndAlso _
-              main.txtDict.Visible AndAlso main.txtWiki.Visible AndAlso main.label7.Visible AndAlso main.txtTip.Visible, "the tools shown")
+              main.txtDict.Visible AndAlso main.txtWiki.Visible AndAlso main.cmdPlay.Visible AndAlso main.txtTip.Visible, "the tools shown")
         WaitFor(Function() main.dow.Image.Width = 23, "the Dow chart from the timer")
         Raise(main, "OnResizeBegin", EventArgs.Empty)
         Check(Not main.timDow.Enabled, "the chart stopped while resizing")
@@ -43,7 +43,7 @@ Public Class ToolsPanelTests
         Check(main.timDow.Enabled, "the chart going again")
 
         Dim news As List(Of String) = Visits(main.brwnews)
-        Raise(main.label7, "OnClick", EventArgs.Empty)
+        Raise(main.cmdPlay, "OnClick", EventArgs.Empty)
         Check(main.Label9.Visible, "Stream buffering... shown")
         WaitFor(Function() news.Contains("http://player.streamtheworld.com/_players/citadel/?sid=826&nid=2920"), "the news stream")
         Raise(main.Timer3, "OnTick", EventArgs.Empty)

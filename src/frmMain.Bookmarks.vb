@@ -49,12 +49,10 @@ Partial Public Class frmMain
     Private Sub treebook_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles treebook.DragOver
         On Error Resume Next
 
-        Dim s As Windows.Forms.TreeView
         Dim t As Windows.Forms.TreeView
         Dim v As Windows.Forms.TreeNode
         Dim u As Point
 
-        s = DirectCast(sender, Windows.Forms.TreeView)
         t = DirectCast(sender, Windows.Forms.TreeView)
 
         ' Create a new point based upon the coordinates of our mouse cursor.
@@ -66,7 +64,7 @@ Partial Public Class frmMain
         u = t.PointToClient(p)
 
         ' Get the node the mouse is over.
-        v = s.GetNodeAt(u)
+        v = t.GetNodeAt(u)
 
     End Sub
 
@@ -88,12 +86,8 @@ Partial Public Class frmMain
         Dim y As New System.Uri(AddressBar)
 
         Dim a As String
-        Dim z As String
 
-        z = "asadd"
-        ' Only the type of z matters: z.GetType is String, so this reads the drag's text data and
-        ' the value "asadd" plays no part.
-        a = CType(e.Data.GetData(z.GetType), String)
+        a = e.Data.GetData(GetType(String))
         a = a.Substring(a.IndexOf(":") + 1).Trim()
 
         ' dim current select node as node
@@ -141,9 +135,7 @@ Partial Public Class frmMain
         ' The node is taken from the last hover, not from e.Node.
         SelectImageIndex2 = HoveredNode.ImageIndex
         If (e.Button = System.Windows.Forms.MouseButtons.Right) Then
-            Dim DeleteNode As New TreeNode
-
-            DeleteNode = HoveredNode
+            Dim DeleteNode As TreeNode = HoveredNode
             DeleteNode.Remove()
             Dim SaveIndex As Integer
             SaveIndex = HoveredNode.ImageIndex
@@ -342,11 +334,9 @@ Partial Public Class frmMain
             brw2.Navigate("https://www.paypal.com/cgi-bin/webscr?cmd=_xclick&business=donations%40mail%2eexample&amount=&no_shipping=2&no_note=1&tax=0&currency_code=USD&bn=PP%2dDonationsBF&charset=UTF%2d8")
 
         End If
-        Dim Ans, Help, Ctxt, mesg
-        mesg = ("Your browser has been redirected to Paypal.com where you can donate any amount you wish. Thank you so much for helping with this cost-free, ad and spyware-free project! All donations received will help keep Bluto improving and free. (Note: If for some reason the link does not work, you can make your donations to donations@mail.example at Paypal.com). Thanks again!")
-        Ctxt = 1000
-        Help = "DEMO.HLP"
-        Ans = MsgBox(mesg, vbOKOnly, "Bluto 7")
+        Dim mesg
+        mesg = "Your browser has been redirected to Paypal.com where you can donate any amount you wish. Thank you so much for helping with this cost-free, ad and spyware-free project! All donations received will help keep Bluto improving and free. (Note: If for some reason the link does not work, you can make your donations to donations@mail.example at Paypal.com). Thanks again!"
+        MsgBox(mesg, vbOKOnly, "Bluto 7")
     End Sub
 
     Private Sub SaveTree()
@@ -357,9 +347,9 @@ Partial Public Class frmMain
 
         ' path to save the treeview with images resource
         'tree
-        TreeViewDataAccess.SaveTreeViewData(Me.treebook, System.String.Concat(AppPath & "\b7\TreeView.xml"))
+        TreeViewDataAccess.SaveTreeViewData(Me.treebook, AppPath & "\b7\TreeView.xml")
         ' image
-        Util.ImageListToFiles(ImageList1, (AppPath & "\b7\icons\"), System.Drawing.Imaging.ImageFormat.Png)
+        Util.ImageListToFiles(ImageList1, AppPath & "\b7\icons\", System.Drawing.Imaging.ImageFormat.Png)
 
 
     End Sub
@@ -390,7 +380,7 @@ Partial Public Class frmMain
             ' Each wheel notch moves the splitter 31 pixels; wheeling up shrinks the top pane. A
             ' value outside the allowed range raises an error that is skipped, leaving the
             ' splitter where it was.
-            SplitContainer1.SplitterDistance = (SplitContainer1.SplitterDistance - 31)
+            SplitContainer1.SplitterDistance = SplitContainer1.SplitterDistance - 31
             If SplitContainer1.SplitterDistance >= Int(Me.Height / 2) Then
                 ' The window title follows whichever pane the split rule treats as active.
                 Me.Text = "Bluto 7: " & brw1.DocumentTitle
@@ -398,7 +388,7 @@ Partial Public Class frmMain
                 Me.Text = "Bluto 7: " & brw2.DocumentTitle
             End If
         Else
-            SplitContainer1.SplitterDistance = (SplitContainer1.SplitterDistance + 31)
+            SplitContainer1.SplitterDistance = SplitContainer1.SplitterDistance + 31
             If SplitContainer1.SplitterDistance >= Int(Me.Height / 2) Then
                 Me.Text = "Bluto 7: " & brw1.DocumentTitle
             Else
@@ -509,13 +499,9 @@ Partial Public Class frmMain
         ' BMA keeps the last hovered label so it can be reset to black before the next one is
         ' highlighted.
         BMA = CType(sender, Label)
-        Dim g As String
-        Dim g1 As Integer
-        g = CType(sender.name, String)
-        g = Mid(g, 4, 2)
-        g1 = CInt(g)
+        Dim Code As Integer = CInt(Mid(sender.Name, 4, 2))
 
-        BMAtip.SetToolTip(BMA, CType(BookMarkStorage(g1, 1), String))
+        BMAtip.SetToolTip(BMA, CType(BookMarkStorage(Code, 1), String))
         BMA.ForeColor = Color.Blue
 
     End Sub
@@ -538,13 +524,9 @@ Partial Public Class frmMain
         On Error Resume Next
         BMB.ForeColor = Color.Black
         BMB = CType(sender, Label)
-        Dim g As String
-        Dim g1 As Integer
-        g = CType(sender.name, String)
-        g = Mid(g, 4, 2)
-        g1 = CInt(g)
+        Dim Code As Integer = CInt(Mid(sender.Name, 4, 2))
 
-        BMBtip.SetToolTip(BMB, CType(BookMarkStorageB(g1, 1), String))
+        BMBtip.SetToolTip(BMB, CType(BookMarkStorageB(Code, 1), String))
         BMB.ForeColor = Color.Blue
 
     End Sub
@@ -563,7 +545,7 @@ Partial Public Class frmMain
             ' "BMA31" returns Nothing, the next test fails, and On Error GoTo 1 leaves without
             ' saving.
             While Not BMA.Text = ""
-                Code = (Code + 1)
+                Code = Code + 1
                 BMA = CType(Me.GetControlByName(Me, "BMA" & Code), Label)
             End While
             AddressBar = add1.Text
@@ -591,7 +573,7 @@ Partial Public Class frmMain
         If e.Button = Windows.Forms.MouseButtons.Right Then
             BMB = CType(Me.GetControlByNameb(Me, "BMB" & Code), Label)
             While Not BMB.Text = ""
-                Code = (Code + 1)
+                Code = Code + 1
                 BMB = CType(Me.GetControlByNameb(Me, "BMB" & Code), Label)
             End While
             AddressBar = add2.Text
@@ -615,7 +597,7 @@ Partial Public Class frmMain
         Dim strBooks As String
         ' The file is plain text despite its extension. The StreamWriter replaces its whole
         ' content on every save.
-        strBooks = System.String.Concat(AppPath & "\b7\Captions7.dll")
+        strBooks = AppPath & "\b7\Captions7.dll"
         Dim writer As New StreamWriter(strBooks)
         Dim r As Integer
         Dim c As Integer
@@ -637,7 +619,7 @@ Partial Public Class frmMain
         On Error Resume Next
         Dim AppPath As String = Application.StartupPath
         Dim strBooks As String
-        strBooks = System.String.Concat(AppPath & "\b7\Captions7b.dll")
+        strBooks = AppPath & "\b7\Captions7b.dll"
         Dim writer As New StreamWriter(strBooks)
         Dim r As Integer
         Dim c As Integer
@@ -712,7 +694,6 @@ Partial Public Class frmMain
 
                     ' Val reads the leading digits of the name, so "4.Png" gives 4.
                     Dim fileA As String = Val(fif.Name)
-                    Dim fileZ As String = fileA
                     Dim someNumber2 As Integer = fileA - 1
                     Dim fileX As String = CStr(someNumber2)
                     Dim fileConverted As String = fileA & ".Png"

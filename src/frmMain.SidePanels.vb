@@ -463,7 +463,7 @@ L0:
         Dim page As String
         Dim Updates As String
         page = client.DownloadString("http://updates.example/BlutoStatus.htm")
-        Updates = (Mid(page, 20, 3))
+        Updates = Mid(page, 20, 3)
         ' Val reads the number in Updates, and 0 when it holds none. Mid is 1-based, so this reads
         ' characters 20 to 22 of the status page; a page shorter than 20 characters or a failed
         ' download gives an empty string.

@@ -18,7 +18,6 @@ Partial Public Class frmMain
 
         Dim strFileName As String
         Dim sw As StreamWriter
-        Dim varTop As Integer
 
         treebook.CollapseAll()
 
@@ -36,19 +35,15 @@ Partial Public Class frmMain
         sw = New StreamWriter(strFileName)
 
         If zoomtoggle Then
-            varTop = 1
-            sw.WriteLine(varTop)
+            sw.WriteLine(1)
         Else
-            varTop = 2
-            sw.WriteLine(varTop)
+            sw.WriteLine(2)
         End If
 
         If TopOn Then
-            varTop = 1
-            sw.WriteLine(varTop)
+            sw.WriteLine(1)
         Else
-            varTop = 2
-            sw.WriteLine(varTop)
+            sw.WriteLine(2)
         End If
 
         sw.Close()
@@ -159,21 +154,16 @@ Partial Public Class frmMain
         brw1.GoHome()
 
         Dim h As Integer
-        h = 1
         Dim sr5 As StreamReader = File.OpenText(mainAppPath & "\b7\Captions7.dll") ' BOOKMARKS 
 
-        Dim f, g As Integer
+        Dim f As Integer
         ' Captions7.dll is read as 30 pairs of lines. The first line of each pair goes to column
         ' 0, which is shown as the caption, and the second goes to column 1.
         For f = 1 To 30
-            Dim strbk As String = sr5.ReadLine
-            BookMarkStorage(f, 0) = strbk
-            Dim strbk1 As String = sr5.ReadLine
-            BookMarkStorage(f, 1) = strbk1
+            BookMarkStorage(f, 0) = sr5.ReadLine
+            BookMarkStorage(f, 1) = sr5.ReadLine
         Next
         sr5.Close()
-
-        BMA = CType(GetControlByName(Me, "BMA" & g), Label)
 
         For h = 1 To 30
             ' Labels BMA1 to BMA30 must exist on the form. A missing one makes the cast or the
@@ -183,20 +173,13 @@ Partial Public Class frmMain
             BMA.BringToFront()
         Next
 
-        h = 1
         Dim sr6 As StreamReader = File.OpenText(mainAppPath & "\b7\Captions7b.dll") ' BOOKMARKS 
 
         For f = 1 To 30
-            Dim strbk3 As String = sr6.ReadLine
-            BookMarkStorageB(f, 0) = strbk3
-            Dim strbk4 As String = sr6.ReadLine
-            BookMarkStorageB(f, 1) = strbk4
+            BookMarkStorageB(f, 0) = sr6.ReadLine
+            BookMarkStorageB(f, 1) = sr6.ReadLine
         Next
         sr6.Close()
-
-        Dim j As Integer
-        j = 1
-        BMB = CType(GetControlByNameb(Me, "BMB" & j), Label)
 
         For h = 1 To 30
             BMB = CType(GetControlByNameb(Me, "BMB" & h), Label)
@@ -245,11 +228,10 @@ Partial Public Class frmMain
         Dim srt As StreamReader = File.OpenText(mainAppPath & "\b7\tips.dll")
         ' The first line of tips.dll is read and not stored. The next 28 lines fill Tips(0) to
         ' Tips(27).
-        Dim strtip As String = srt.ReadLine
+        srt.ReadLine()
 
         For z = 0 To 27
-            Dim strbk6 As String = srt.ReadLine
-            Tips(z) = strbk6
+            Tips(z) = srt.ReadLine
         Next
         srt.Close()
 
@@ -276,11 +258,8 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.Enter Then
 
-            Dim MySite As Integer = 0
-
-            MySite = InStr(add1.Text, "amazon.com")
-            If MySite <> 0 Then
-                add1.Text = ("http://www.amazon.com/exec/obidos/redirect-home/AFFILIATE-TAG")
+            If InStr(add1.Text, "amazon.com") <> 0 Then
+                add1.Text = "http://www.amazon.com/exec/obidos/redirect-home/AFFILIATE-TAG"
             End If
 
             brw1.Navigate(add1.Text)
@@ -302,10 +281,8 @@ Partial Public Class frmMain
                 ' The whole address is replaced by the clipboard text, and navigation starts at
                 ' once.
                 add1.Text = Clipboard.GetText
-                Dim MySite As Integer = 0
-                MySite = InStr(add1.Text, "amazon.com")
-                If MySite <> 0 Then
-                    add1.Text = ("http://www.amazon.com/exec/obidos/redirect-home/AFFILIATE-TAG")
+                If InStr(add1.Text, "amazon.com") <> 0 Then
+                    add1.Text = "http://www.amazon.com/exec/obidos/redirect-home/AFFILIATE-TAG"
                     brw1.Navigate(add1.Text)
                 Else
                     brw1.Navigate(add1.Text)
@@ -368,11 +345,8 @@ Partial Public Class frmMain
 
         If e.KeyCode = Keys.Enter Then
 
-            Dim MySite As Integer = 0
-            MySite = InStr(add2.Text, "amazon.com")
-
-            If MySite <> 0 Then
-                add2.Text = ("http://www.amazon.com/exec/obidos/redirect-home/AFFILIATE-TAG")
+            If InStr(add2.Text, "amazon.com") <> 0 Then
+                add2.Text = "http://www.amazon.com/exec/obidos/redirect-home/AFFILIATE-TAG"
             End If
 
             brw2.Navigate(add2.Text)
@@ -391,11 +365,8 @@ Partial Public Class frmMain
             If e.KeyChar = ChrW(22) Then
 
                 add2.Text = Clipboard.GetText
-                Dim MySite As Integer = 0
-                MySite = InStr(add2.Text, "amazon.com")
-
-                If MySite <> 0 Then
-                    add2.Text = ("http://www.amazon.com/exec/obidos/redirect-home/AFFILIATE-TAG")
+                If InStr(add2.Text, "amazon.com") <> 0 Then
+                    add2.Text = "http://www.amazon.com/exec/obidos/redirect-home/AFFILIATE-TAG"
                     brw2.Navigate(add2.Text)
                 Else
                     brw2.Navigate(add2.Text)
@@ -679,7 +650,7 @@ Partial Public Class frmMain
 
         ' The favicon is fetched synchronously over plain http from the host root, so a slow host
         ' delays this handler.
-        Dim siteico8 As String = "http://" & (autoico8.Host) & "/favicon.ico"
+        Dim siteico8 As String = "http://" & autoico8.Host & "/favicon.ico"
 
         Dim fxicon8 As WebRequest = WebRequest.Create(siteico8)
         Dim fxresp8 As HttpWebResponse = CType(fxicon8.GetResponse, HttpWebResponse)
@@ -722,7 +693,7 @@ Partial Public Class frmMain
         Me.Text = "Bluto 7: " & brw2.DocumentTitle
 
         Dim autoico9 As System.Uri = New System.Uri(add2.Text)
-        Dim siteico9 As String = "http://" & (autoico9.Host) & "/favicon.ico"
+        Dim siteico9 As String = "http://" & autoico9.Host & "/favicon.ico"
         Dim fxicon9 As WebRequest = WebRequest.Create(siteico9)
         Dim fxresp9 As HttpWebResponse = CType(fxicon9.GetResponse, HttpWebResponse)
         Dim fxstream9 As Stream = fxresp9.GetResponseStream
